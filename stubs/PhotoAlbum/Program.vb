@@ -5,7 +5,7 @@
 ' Usage: mono PhotoAlbum.exe PORT FOLDER
 Module Program
     Sub Main(args As String())
-        Dim folder As String = Path.GetFullPath(args(1))
+        Dim folder As String = args(1)
         Dim listener As New TcpListener(IPAddress.Loopback, CInt(args(0)))
         listener.Start()
         Do
@@ -27,7 +27,7 @@ Module Program
         If target.Contains("://") Then
             target = New Uri(target).AbsolutePath
         End If
-        Dim photo As String = Path.GetFullPath(Path.Combine(folder, Uri.UnescapeDataString(target).TrimStart("/"c)))
+        Dim photo As String = Path.Combine(folder, Uri.UnescapeDataString(target).TrimStart("/"c))
         Dim body As Byte() = Encoding.ASCII.GetBytes("Not Found")
         Dim head As String = "HTTP/1.1 404 Not Found" & vbCrLf & "Content-Type: text/plain"
         If File.Exists(photo) Then
