@@ -24,15 +24,13 @@ Namespace My.Resources
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("NORDEMEX.Resources", GetType(Resources).Assembly)
-                    resourceMan = temp
+                    resourceMan = New Global.System.Resources.ResourceManager("NORDEMEX.Resources", GetType(Resources).Assembly)
                 End If
                 Return resourceMan
             End Get
         End Property
 
         '''<summary>
-        '''  すべてについて、現在のスレッドの CurrentUICulture プロパティをオーバーライドします
         '''  現在のスレッドの CurrentUICulture プロパティをオーバーライドします。
         '''</summary>
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
